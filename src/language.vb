@@ -247,143 +247,7 @@ MAC:
                 ' The setting is changed before the file is read. If reading or relabelling fails,
                 ' it still points at the temp copy.
                 My.Settings.lang = files
-                ' Encoding.Default is the system ANSI code page. StreamReader still switches to
-                ' UTF-8 or UTF-16 when the file starts with a byte order mark.
-                see = System.Text.Encoding.Default
-                mfe = New FileStream(My.Settings.lang, FileMode.Open, FileAccess.Read)
-                mse = New StreamReader(mfe, see)
-                Main.langbox.Text = mse.ReadToEnd()
-                ' Closing the reader also closes the FileStream beneath it.
-                mse.Close()
-                ' Pack texts sit at fixed zero-based line numbers, mostly three apart, so Lines(5)
-                ' is the sixth line of the file. A pack with fewer lines than an index requested
-                ' throws at that assignment.
-                with Main
-                    .locationlab.Text = Main.langbox.Lines(5)
-                    .describer.SetToolTip(.settings_pic, Main.langbox.Lines(8))
-                    .describer.SetToolTip(.languages_pic, Main.langbox.Lines(11))
-                    .describer.SetToolTip(.Themes_pic, Main.langbox.Lines(14))
-                    .browselab1.Text = Main.langbox.Lines(17)
-                    .browselab2.Text = Main.langbox.Lines(20)
-                    .cpu_title.Text = Main.langbox.Lines(23)
-                    .ram_title.Text = Main.langbox.Lines(26)
-                    .developerlab.Text = Main.langbox.Lines(29)
-                    .browsecon.Text = Main.langbox.Lines(280)
-                    .launchcon.Text = Main.langbox.Lines(283)
-                    .Settings_con.Text = Main.langbox.Lines(286)
-                    .Generals_con.Text = Main.langbox.Lines(289)
-                    .Languages_con.Text = Main.langbox.Lines(292)
-                    .Themes_con.Text = Main.langbox.Lines(295)
-                    .Tools_con.Text = Main.langbox.Lines(298)
-                    .Abouts_con.Text = Main.langbox.Lines(301)
-                    .endcon.Text = Main.langbox.Lines(304)
-                    .Closecon.Text = Main.langbox.Lines(307)
-                    .browser.Description = Main.langbox.Lines(258)
-                    .share_lab.Text = Main.langbox.Lines(371)
-                end with
-                with FixChoice
-                    .reg_lab.Text = Main.langbox.Lines(374)
-                    .deep_lab.Text = Main.langbox.Lines(377)
-                    .cancel_lab.Text = Main.langbox.Lines(380)
-                end with
-                with settings
-                    .Text = Main.langbox.Lines(36)
-                    .generallab.Text = Main.langbox.Lines(39)
-                    .languagelab.Text = Main.langbox.Lines(42)
-                    .themelab.Text = Main.langbox.Lines(45)
-                    .toollab.Text = Main.langbox.Lines(48)
-                    .aboutlab.Text = Main.langbox.Lines(51)
-                end with
-                With general
-                    .optiongroup.Text = Main.langbox.Lines(58)
-                    .attributegroup.Text = Main.langbox.Lines(61)
-                    .run_startupcheck.Text = Main.langbox.Lines(64)
-                    .notifycheck.Text = Main.langbox.Lines(67)
-                    .updatecheck.Text = Main.langbox.Lines(70)
-                    .opencheck.Text = Main.langbox.Lines(73)
-                    .readonlycheck.Text = Main.langbox.Lines(76)
-                    .archivecheck.Text = Main.langbox.Lines(79)
-                    .hiddencheck.Text = Main.langbox.Lines(82)
-                    .systemcheck.Text = Main.langbox.Lines(85)
-                    .folderscheck.Text = Main.langbox.Lines(88)
-                End With
-                With Me
-                    .importgroup.Text = Main.langbox.Lines(95)
-                    .makelanggroup.Text = Main.langbox.Lines(98)
-                    .langstat.Text = Main.langbox.Lines(101)
-                    .langstatfull.Text = Main.langbox.Lines(104)
-                    .importlangbutt.Text = Main.langbox.Lines(107)
-                    .defaultlangbutt.Text = Main.langbox.Lines(110)
-                    .downloadlangbutt.Text = Main.langbox.Lines(113)
-                    .open_butt.Text = Main.langbox.Lines(116)
-                    .save_butt.Text = Main.langbox.Lines(119)
-                    .notedes.Text = Main.langbox.Lines(122)
-                    .save_dialog.Title = Main.langbox.Lines(264)
-                End With
-                With theme
-                    .mainmenu_group.Text = Main.langbox.Lines(129)
-                    .browsebutt_group.Text = Main.langbox.Lines(132)
-                    .loctextcol_lab.Text = Main.langbox.Lines(135)
-                    .loctextcol_cusbutt.Text = Main.langbox.Lines(150)
-                    .loctextcol_defbutt.Text = Main.langbox.Lines(153)
-                    .textcol_lab.Text = Main.langbox.Lines(138)
-                    .textcol_cusbutt.Text = Main.langbox.Lines(150)
-                    .textcol_defbutt.Text = Main.langbox.Lines(153)
-                    .backcol_lab.Text = Main.langbox.Lines(141)
-                    .backcol_cusbutt.Text = Main.langbox.Lines(150)
-                    .backcol_defbutt.Text = Main.langbox.Lines(153)
-                    .backimg_lab.Text = Main.langbox.Lines(144)
-                    .backimg_cusbutt.Text = Main.langbox.Lines(150)
-                    .backimg_defbutt.Text = Main.langbox.Lines(153)
-                    .backcol_lab2.Text = Main.langbox.Lines(141)
-                    .backcol_normbutt.Text = Main.langbox.Lines(156)
-                    .backcol_clickbutt.Text = Main.langbox.Lines(159)
-                    .textcol_lab2.Text = Main.langbox.Lines(138)
-                    .textcol_normbutt.Text = Main.langbox.Lines(156)
-                    .textcol_clickbutt.Text = Main.langbox.Lines(159)
-                    .framecol_lab.Text = Main.langbox.Lines(147)
-                    .framecol_normbutt.Text = Main.langbox.Lines(156)
-                    .framecol_clickbutt.Text = Main.langbox.Lines(159)
-                    .browsebutt_defbutt.Text = Main.langbox.Lines(153)
-                End With
-                With tool
-                    .hfconsole_lab.Text = Main.langbox.Lines(166)
-                    .hfconsole_des.Text = Main.langbox.Lines(169)
-                    .tryconsole_butt.Text = Main.langbox.Lines(172)
-                    .deployconsole_butt.Text = Main.langbox.Lines(175)
-                    .hm_lab.Text = Main.langbox.Lines(178)
-                    .hm_des.Text = Main.langbox.Lines(181)
-                    .hm_attrib.Text = Main.langbox.Lines(184)
-                    .hm_readonlycheck.Text = Main.langbox.Lines(187)
-                    .hm_archivecheck.Text = Main.langbox.Lines(190)
-                    .hm_hiddencheck.Text = Main.langbox.Lines(193)
-                    .hm_browsebutt.Text = Main.langbox.Lines(196)
-                    .update_lab.Text = Main.langbox.Lines(199)
-                    .update_des.Text = Main.langbox.Lines(202)
-                    .update_butt.Text = Main.langbox.Lines(205)
-                    .cpulab.Text = Main.langbox.Lines(214)
-                    .ramlab.Text = Main.langbox.Lines(217)
-                    .netlab.Text = Main.langbox.Lines(220)
-                    .browser.Description = Main.langbox.Lines(267)
-                End With
-                With about
-                    .productdes.Text = Main.langbox.Lines(227)
-                    ' Only the prefix comes from the pack. The phone number is appended in code,
-                    ' so packs cannot change it.
-                    .calldes.Text = Main.langbox.Lines(239) & " +1 555 010 0100"
-                    .webdes.Text = Main.langbox.Lines(242)
-                    .contact_us.Text = Main.langbox.Lines(420)
-                    .contact_dev.Text = Main.langbox.Lines(423)
-                    .fb_lab.Text = Main.langbox.Lines(426)
-                    .youtube_lab.Text = Main.langbox.Lines(429)
-                    .blogger_lab.Text = Main.langbox.Lines(432)
-                    .dev_fb_lab.Text = Main.langbox.Lines(435)
-                    .dev_twitter_lab.Text = Main.langbox.Lines(438)
-                End With
-                With waitingform
-                    .waitlab1.Text = Main.langbox.Lines(270)
-                    .waitlab2.Text = Main.langbox.Lines(273)
-                End With
+                loadlang()
                 If My.Settings.lang = "default" Then
                     MsgBox("Language settings have been customized", MsgBoxStyle.Information, "Imported Language")
                 Else
@@ -393,5 +257,149 @@ MAC:
         Catch ex As Exception
 
         End Try
+    End Sub
+
+    ''' <summary>
+    ''' Reads the pack that My.Settings.lang names into Main's langbox and relabels every form from
+    ''' it. Import and Main's start both call this; an exception goes to the caller.
+    ''' </summary>
+    Friend Sub loadlang()
+        ' Encoding.Default is the system ANSI code page. StreamReader still switches to
+        ' UTF-8 or UTF-16 when the file starts with a byte order mark.
+        see = System.Text.Encoding.Default
+        mfe = New FileStream(My.Settings.lang, FileMode.Open, FileAccess.Read)
+        mse = New StreamReader(mfe, see)
+        Main.langbox.Text = mse.ReadToEnd()
+        ' Closing the reader also closes the FileStream beneath it.
+        mse.Close()
+        ' Pack texts sit at fixed zero-based line numbers, mostly three apart, so Lines(5)
+        ' is the sixth line of the file. A pack with fewer lines than an index requested
+        ' throws at that assignment.
+        with Main
+            .locationlab.Text = Main.langbox.Lines(5)
+            .describer.SetToolTip(.settings_pic, Main.langbox.Lines(8))
+            .describer.SetToolTip(.languages_pic, Main.langbox.Lines(11))
+            .describer.SetToolTip(.Themes_pic, Main.langbox.Lines(14))
+            .browselab1.Text = Main.langbox.Lines(17)
+            .browselab2.Text = Main.langbox.Lines(20)
+            .cpu_title.Text = Main.langbox.Lines(23)
+            .ram_title.Text = Main.langbox.Lines(26)
+            .developerlab.Text = Main.langbox.Lines(29)
+            .browsecon.Text = Main.langbox.Lines(280)
+            .launchcon.Text = Main.langbox.Lines(283)
+            .Settings_con.Text = Main.langbox.Lines(286)
+            .Generals_con.Text = Main.langbox.Lines(289)
+            .Languages_con.Text = Main.langbox.Lines(292)
+            .Themes_con.Text = Main.langbox.Lines(295)
+            .Tools_con.Text = Main.langbox.Lines(298)
+            .Abouts_con.Text = Main.langbox.Lines(301)
+            .endcon.Text = Main.langbox.Lines(304)
+            .Closecon.Text = Main.langbox.Lines(307)
+            .browser.Description = Main.langbox.Lines(258)
+            .share_lab.Text = Main.langbox.Lines(371)
+        end with
+        with FixChoice
+            .reg_lab.Text = Main.langbox.Lines(374)
+            .deep_lab.Text = Main.langbox.Lines(377)
+            .cancel_lab.Text = Main.langbox.Lines(380)
+        end with
+        with settings
+            .Text = Main.langbox.Lines(36)
+            .generallab.Text = Main.langbox.Lines(39)
+            .languagelab.Text = Main.langbox.Lines(42)
+            .themelab.Text = Main.langbox.Lines(45)
+            .toollab.Text = Main.langbox.Lines(48)
+            .aboutlab.Text = Main.langbox.Lines(51)
+        end with
+        With general
+            .optiongroup.Text = Main.langbox.Lines(58)
+            .attributegroup.Text = Main.langbox.Lines(61)
+            .run_startupcheck.Text = Main.langbox.Lines(64)
+            .notifycheck.Text = Main.langbox.Lines(67)
+            .updatecheck.Text = Main.langbox.Lines(70)
+            .opencheck.Text = Main.langbox.Lines(73)
+            .readonlycheck.Text = Main.langbox.Lines(76)
+            .archivecheck.Text = Main.langbox.Lines(79)
+            .hiddencheck.Text = Main.langbox.Lines(82)
+            .systemcheck.Text = Main.langbox.Lines(85)
+            .folderscheck.Text = Main.langbox.Lines(88)
+        End With
+        With Me
+            .importgroup.Text = Main.langbox.Lines(95)
+            .makelanggroup.Text = Main.langbox.Lines(98)
+            .langstat.Text = Main.langbox.Lines(101)
+            .langstatfull.Text = Main.langbox.Lines(104)
+            .importlangbutt.Text = Main.langbox.Lines(107)
+            .defaultlangbutt.Text = Main.langbox.Lines(110)
+            .downloadlangbutt.Text = Main.langbox.Lines(113)
+            .open_butt.Text = Main.langbox.Lines(116)
+            .save_butt.Text = Main.langbox.Lines(119)
+            .notedes.Text = Main.langbox.Lines(122)
+            .save_dialog.Title = Main.langbox.Lines(264)
+        End With
+        With theme
+            .mainmenu_group.Text = Main.langbox.Lines(129)
+            .browsebutt_group.Text = Main.langbox.Lines(132)
+            .loctextcol_lab.Text = Main.langbox.Lines(135)
+            .loctextcol_cusbutt.Text = Main.langbox.Lines(150)
+            .loctextcol_defbutt.Text = Main.langbox.Lines(153)
+            .textcol_lab.Text = Main.langbox.Lines(138)
+            .textcol_cusbutt.Text = Main.langbox.Lines(150)
+            .textcol_defbutt.Text = Main.langbox.Lines(153)
+            .backcol_lab.Text = Main.langbox.Lines(141)
+            .backcol_cusbutt.Text = Main.langbox.Lines(150)
+            .backcol_defbutt.Text = Main.langbox.Lines(153)
+            .backimg_lab.Text = Main.langbox.Lines(144)
+            .backimg_cusbutt.Text = Main.langbox.Lines(150)
+            .backimg_defbutt.Text = Main.langbox.Lines(153)
+            .backcol_lab2.Text = Main.langbox.Lines(141)
+            .backcol_normbutt.Text = Main.langbox.Lines(156)
+            .backcol_clickbutt.Text = Main.langbox.Lines(159)
+            .textcol_lab2.Text = Main.langbox.Lines(138)
+            .textcol_normbutt.Text = Main.langbox.Lines(156)
+            .textcol_clickbutt.Text = Main.langbox.Lines(159)
+            .framecol_lab.Text = Main.langbox.Lines(147)
+            .framecol_normbutt.Text = Main.langbox.Lines(156)
+            .framecol_clickbutt.Text = Main.langbox.Lines(159)
+            .browsebutt_defbutt.Text = Main.langbox.Lines(153)
+        End With
+        With tool
+            .hfconsole_lab.Text = Main.langbox.Lines(166)
+            .hfconsole_des.Text = Main.langbox.Lines(169)
+            .tryconsole_butt.Text = Main.langbox.Lines(172)
+            .deployconsole_butt.Text = Main.langbox.Lines(175)
+            .hm_lab.Text = Main.langbox.Lines(178)
+            .hm_des.Text = Main.langbox.Lines(181)
+            .hm_attrib.Text = Main.langbox.Lines(184)
+            .hm_readonlycheck.Text = Main.langbox.Lines(187)
+            .hm_archivecheck.Text = Main.langbox.Lines(190)
+            .hm_hiddencheck.Text = Main.langbox.Lines(193)
+            .hm_browsebutt.Text = Main.langbox.Lines(196)
+            .update_lab.Text = Main.langbox.Lines(199)
+            .update_des.Text = Main.langbox.Lines(202)
+            .update_butt.Text = Main.langbox.Lines(205)
+            .cpulab.Text = Main.langbox.Lines(214)
+            .ramlab.Text = Main.langbox.Lines(217)
+            .netlab.Text = Main.langbox.Lines(220)
+            .browser.Description = Main.langbox.Lines(267)
+        End With
+        With about
+            .productdes.Text = Main.langbox.Lines(227)
+            ' Only the prefix comes from the pack. The phone number is appended in code,
+            ' so packs cannot change it.
+            .calldes.Text = Main.langbox.Lines(239) & " +1 555 010 0100"
+            .webdes.Text = Main.langbox.Lines(242)
+            .contact_us.Text = Main.langbox.Lines(420)
+            .contact_dev.Text = Main.langbox.Lines(423)
+            .fb_lab.Text = Main.langbox.Lines(426)
+            .youtube_lab.Text = Main.langbox.Lines(429)
+            .blogger_lab.Text = Main.langbox.Lines(432)
+            .dev_fb_lab.Text = Main.langbox.Lines(435)
+            .dev_twitter_lab.Text = Main.langbox.Lines(438)
+        End With
+        With waitingform
+            .waitlab1.Text = Main.langbox.Lines(270)
+            .waitlab2.Text = Main.langbox.Lines(273)
+        End With
     End Sub
 End Class

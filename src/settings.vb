@@ -29,7 +29,7 @@ Public Class settings
     ''' its parent panel. Every entry handler sets all five entries and pages, so adding an entry
     ''' means editing each handler.
     ''' </summary>
-    Private Sub generallab_Click(sender As Object, e As EventArgs) Handles generallab.Click, generalpic.Click, generalbutt.Click
+    Friend Sub generallab_Click(sender As Object, e As EventArgs) Handles generallab.Click, generalpic.Click, generalbutt.Click
         generalbutt.BackgroundImage = My.Resources.Bar
         generallab.ForeColor = Color.WhiteSmoke
         languagebutt.BackgroundImage = Nothing
@@ -47,7 +47,7 @@ Public Class settings
         about.Hide()
     End Sub
 
-    Private Sub languagelab_Click(sender As Object, e As EventArgs) Handles languagelab.Click, languagepic.Click, languagebutt.Click
+    Friend Sub languagelab_Click(sender As Object, e As EventArgs) Handles languagelab.Click, languagepic.Click, languagebutt.Click
         generalbutt.BackgroundImage = Nothing
         generallab.ForeColor = Color.Gainsboro
         languagebutt.BackgroundImage = My.Resources.Bar
@@ -65,7 +65,7 @@ Public Class settings
         about.Hide()
     End Sub
 
-    Private Sub themelab_Click(sender As Object, e As EventArgs) Handles themelab.Click, themepic.Click, themebutt.Click
+    Friend Sub themelab_Click(sender As Object, e As EventArgs) Handles themelab.Click, themepic.Click, themebutt.Click
         generalbutt.BackgroundImage = Nothing
         generallab.ForeColor = Color.Gainsboro
         languagebutt.BackgroundImage = Nothing
@@ -83,7 +83,7 @@ Public Class settings
         about.Hide()
     End Sub
 
-    Private Sub toollab_Click(sender As Object, e As EventArgs) Handles toollab.Click, toolpic.Click, toolbutt.Click
+    Friend Sub toollab_Click(sender As Object, e As EventArgs) Handles toollab.Click, toolpic.Click, toolbutt.Click
         generalbutt.BackgroundImage = Nothing
         generallab.ForeColor = Color.Gainsboro
         languagebutt.BackgroundImage = Nothing
@@ -101,7 +101,7 @@ Public Class settings
         about.Hide()
     End Sub
 
-    Private Sub aboutlab_Click(sender As Object, e As EventArgs) Handles aboutlab.Click, aboutpic.Click, aboutbutt.Click
+    Friend Sub aboutlab_Click(sender As Object, e As EventArgs) Handles aboutlab.Click, aboutpic.Click, aboutbutt.Click
         generalbutt.BackgroundImage = Nothing
         generallab.ForeColor = Color.Gainsboro
         languagebutt.BackgroundImage = Nothing

@@ -57,7 +57,7 @@ Public Class updater
 
             ' ask the user if he wants to update the app.
 
-            Dim request As HttpWebRequest = WebRequest.Create("https://downloads.example/updater.txt")
+            Dim request As HttpWebRequest = WebRequest.Create(My.Settings.updater_url)
             Dim response As HttpWebResponse = request.GetResponse()
             Dim sr As New StreamReader(response.GetResponseStream())
 
@@ -118,7 +118,7 @@ Public Class updater
 
             ' ask the user if he wants to update the app.
 
-            Dim request As HttpWebRequest = WebRequest.Create("https://downloads.example/updater.txt")
+            Dim request As HttpWebRequest = WebRequest.Create(My.Settings.updater_url)
             Dim response As HttpWebResponse = request.GetResponse()
             Dim sr As New StreamReader(response.GetResponseStream())
 
