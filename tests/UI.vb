@@ -2,6 +2,8 @@ Imports System.Reflection
 Imports System.Threading
 Imports System.Collections.Concurrent
 
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
 ''' <summary>
 ''' Test helpers. Every form is touched on one STA thread, so that My.Forms' default instances are
 ''' the same ones that the program's own code reaches. Modal dialogs are answered by a timer from a
@@ -60,7 +62,7 @@ Friend Module UI
                          done.Set()
                      End Try
                  End Sub)
-        If Not done.Wait(120000) Then Throw New TimeoutException("the UI thread hangs")
+        If Not done.Wait(60000) Then Throw New TimeoutException("the UI thread hangs; seen: " & String.Join(" | ", Seen))
         If err IsNot Nothing Then Throw New Exception(err.ToString(), err)
     End Sub
 
@@ -103,16 +105,27 @@ Friend Module UI
     End Sub
 
     Private Sub Answering(sender As Object, e As EventArgs)
-        If answered IsNot Nothing AndAlso Not answered.Visible Then answered = Nothing
         Dim f As Form = Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(x) x.Modal AndAlso x.Visible AndAlso x IsNot answered)
         If f Is Nothing Then Return
         Dim text As FieldInfo = f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
         Seen.Add(f.Text & ": " & If(text Is Nothing, "", CStr(text.GetValue(f))))
         answered = f
+        ' A dialog component shows the same form each time: it counts as new once it has hidden.
+        Dim hidden As EventHandler = Nothing
+        hidden = Sub()
+                     answered = Nothing
+                     RemoveHandler f.VisibleChanged, hidden
+                 End Sub
+        AddHandler f.VisibleChanged, hidden
         If answers.Count = 0 Then
             f.DialogResult = DialogResult.Cancel
         Else
-            answers.Dequeue()(f)
+            Try
+                answers.Dequeue()(f)
+            Catch ex As Exception
+                Seen.Add(ex.ToString())
+                f.DialogResult = DialogResult.Cancel
+            End Try
         End If
     End Sub
 
@@ -129,7 +142,7 @@ Friend Module UI
         Try
             GetType(Control).GetMethod(method, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {e})
         Catch ex As TargetInvocationException
-            Throw ex.InnerException
+            Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(ex.InnerException).Throw()
         End Try
     End Sub
 
@@ -137,5 +150,20 @@ Friend Module UI
         Dim d As String = Path.Combine(Path.GetTempPath(), "hftest-" & Guid.NewGuid().ToString("N"))
         Directory.CreateDirectory(d)
         Return d
+    End Function
+End Module
+
+Friend Module Dialogs
+    ''' <summary>Types a file name into an open or save dialog and presses its accept button.</summary>
+    Friend Function Pick(file As String) As Action(Of Form)
+        Return Sub(f)
+                   Dim box As Control = All(f).First(Function(c) c.GetType() Is GetType(ComboBox) AndAlso CType(c, ComboBox).DropDownStyle = ComboBoxStyle.DropDown)
+                   box.Text = file
+                   All(f).OfType(Of Button)().First(Function(b) b.Text = "Open" OrElse b.Text = "Save").PerformClick()
+               End Sub
+    End Function
+
+    Friend Function All(c As Control) As IEnumerable(Of Control)
+        Return c.Controls.Cast(Of Control)().SelectMany(Function(x) {x}.Concat(All(x)))
     End Function
 End Module
