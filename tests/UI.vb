@@ -120,12 +120,16 @@ Friend Module UI
         If answers.Count = 0 Then
             f.DialogResult = DialogResult.Cancel
         Else
-            Try
-                answers.Dequeue()(f)
-            Catch ex As Exception
-                Seen.Add(ex.ToString())
-                f.DialogResult = DialogResult.Cancel
-            End Try
+            ' Answered after the tick, so that a dialog that the answer opens is met by a later tick.
+            Dim a As Action(Of Form) = answers.Dequeue()
+            f.BeginInvoke(Sub()
+                              Try
+                                  a(f)
+                              Catch ex As Exception
+                                  Seen.Add(ex.ToString())
+                                  f.DialogResult = DialogResult.Cancel
+                              End Try
+                          End Sub)
         End If
     End Sub
 
@@ -157,7 +161,7 @@ Friend Module Dialogs
     ''' <summary>Types a file name into an open or save dialog and presses its accept button.</summary>
     Friend Function Pick(file As String) As Action(Of Form)
         Return Sub(f)
-                   Dim box As Control = All(f).First(Function(c) c.GetType() Is GetType(ComboBox) AndAlso CType(c, ComboBox).DropDownStyle = ComboBoxStyle.DropDown)
+                   Dim box As Control = All(f).Last(Function(c) c.GetType() Is GetType(ComboBox))
                    box.Text = file
                    All(f).OfType(Of Button)().First(Function(b) b.Text = "Open" OrElse b.Text = "Save").PerformClick()
                End Sub
