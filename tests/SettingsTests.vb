@@ -53,7 +53,8 @@ Public Class SettingsTests
                    Assert.True(Forms.Main.notifybutt.Visible)
                    Settings.Save()
                    Settings.Reload()
-                   Assert.Equal({"true", "false", "true", "false", "true"}, {Settings.attrib_r, Settings.attrib_a, Settings.autoupdate, Settings.attrib_dir, Settings.notifyicon})
+                   Assert.Equal({"true", "false", "true", "false", "true", "true"}, {Settings.attrib_r, Settings.attrib_a, Settings.autoupdate, Settings.attrib_dir, Settings.notifyicon, Settings.attrib_h})
+                   Assert.Equal(Color.DimGray, Settings.textcol)
                End Sub)
     End Sub
 
