@@ -212,7 +212,7 @@ Partial Class Main
         Me.cpu_lab.BackColor = System.Drawing.Color.Transparent
         Me.cpu_lab.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.cpu_lab.ForeColor = System.Drawing.Color.DimGray
-        Me.cpu_lab.Location = New System.Drawing.Point(60, 166)
+        Me.cpu_lab.Location = New System.Drawing.Point(110, 166)
         Me.cpu_lab.Name = "cpu_lab"
         Me.cpu_lab.Size = New System.Drawing.Size(23, 15)
         Me.cpu_lab.TabIndex = 11
@@ -236,7 +236,7 @@ Partial Class Main
         Me.ram_lab.BackColor = System.Drawing.Color.Transparent
         Me.ram_lab.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ram_lab.ForeColor = System.Drawing.Color.DimGray
-        Me.ram_lab.Location = New System.Drawing.Point(60, 188)
+        Me.ram_lab.Location = New System.Drawing.Point(110, 188)
         Me.ram_lab.Name = "ram_lab"
         Me.ram_lab.Size = New System.Drawing.Size(23, 15)
         Me.ram_lab.TabIndex = 13
