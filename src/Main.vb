@@ -107,17 +107,22 @@ Public Class Main
         If My.Settings.attrib_h = "true" Then remove = remove Or FileAttributes.Hidden
         If My.Settings.attrib_s = "true" Then remove = remove Or FileAttributes.System
         For Each item As String In Directory.GetFileSystemEntries(path)
-            Try
-                Dim isdir As Boolean = Directory.Exists(item)
-                If Not isdir OrElse My.Settings.attrib_dir = "true" Then
+            Dim isdir As Boolean = Directory.Exists(item)
+            If Not isdir OrElse My.Settings.attrib_dir = "true" Then
+                Try
                     File.SetAttributes(item, File.GetAttributes(item) And Not remove)
-                End If
-                If isdir AndAlso deep Then
-                    fixfolder(item, True)
-                End If
-            Catch ex As Exception
+                Catch ex As Exception
 
-            End Try
+                End Try
+            End If
+            ' A folder that could not be changed is still gone into.
+            If isdir AndAlso deep Then
+                Try
+                    fixfolder(item, True)
+                Catch ex As Exception
+
+                End Try
+            End If
         Next
     End Sub
 
