@@ -120,12 +120,15 @@ Public Class settings
     End Sub
 
     ''' <summary>
-    ''' Cancelling the close keeps this instance and its page state alive. Load runs only on the
-    ''' first show, so the pages are not added twice when the window is reopened.
+    ''' Cancelling the user's close keeps this instance and its page state alive. Load runs only on
+    ''' the first show, so the pages are not added twice when the window is reopened. A shutdown or
+    ''' an exit of the program is not cancelled.
     ''' </summary>
     Private Sub settings_FormClosing(sender As Object, e As FormClosingEventArgs) Handles MyBase.FormClosing
-        e.Cancel = True
-        Me.Hide()
+        If e.CloseReason = CloseReason.UserClosing Then
+            e.Cancel = True
+            Me.Hide()
+        End If
     End Sub
 
 End Class

@@ -21,6 +21,9 @@ Public Class SettingsTests
                    s.Close()
                    Assert.False(s.Visible)
                    Assert.False(s.IsDisposed)
+                   Dim shutdown As New FormClosingEventArgs(CloseReason.WindowsShutDown, False)
+                   Raise(s, "OnFormClosing", shutdown)
+                   Assert.False(shutdown.Cancel)
                End Sub)
     End Sub
 

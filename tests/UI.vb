@@ -144,7 +144,7 @@ Friend Module UI
 
     Friend Sub Raise(c As Control, method As String, e As EventArgs)
         Try
-            GetType(Control).GetMethod(method, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {e})
+            c.GetType().GetMethod(method, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {e})
         Catch ex As TargetInvocationException
             Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(ex.InnerException).Throw()
         End Try
