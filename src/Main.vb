@@ -18,7 +18,7 @@ Public Class Main
         Me.BackColor = My.Settings.backcol
         Try
             If My.Settings.backimg <> "" Then
-                Me.BackgroundImage = Image.FromFile(My.Settings.backimg)
+                Me.BackgroundImage = Image.FromStream(New MemoryStream(File.ReadAllBytes(My.Settings.backimg)))
             End If
         Catch ex As Exception
 

@@ -139,7 +139,9 @@ Public Class general
         If run_startupcheck.Checked = True Then
             My.Settings.winstartup = "true"
             Try
-                My.Computer.Registry.LocalMachine.OpenSubKey("SOFTWARE\Microsoft\Windows\CurrentVersion\Run", True).SetValue(Application.ProductName, Application.ExecutablePath)
+                Using run As RegistryKey = My.Computer.Registry.LocalMachine.OpenSubKey("SOFTWARE\Microsoft\Windows\CurrentVersion\Run", True)
+                    run.SetValue(Application.ProductName, Application.ExecutablePath)
+                End Using
             Catch ex As Exception
 
             End Try
@@ -148,7 +150,9 @@ Public Class general
             Try
                 ' DeleteValue throws when no such value exists; that case is swallowed, so turning
                 ' this off twice is harmless.
-                My.Computer.Registry.LocalMachine.OpenSubKey("SOFTWARE\Microsoft\Windows\CurrentVersion\Run", True).DeleteValue(Application.ProductName)
+                Using run As RegistryKey = My.Computer.Registry.LocalMachine.OpenSubKey("SOFTWARE\Microsoft\Windows\CurrentVersion\Run", True)
+                    run.DeleteValue(Application.ProductName)
+                End Using
             Catch ex As Exception
 
             End Try

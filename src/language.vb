@@ -222,7 +222,7 @@ MAC:
                     MsgBox("Language settings have been defaulted", MsgBoxStyle.Information, "Defaulted Language")
                 End If
             Catch ex As Exception
-
+                MsgBox(ex.Message)
             End Try
         End If
     End Sub

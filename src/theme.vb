@@ -67,9 +67,13 @@ Public Class theme
     Private Sub backimg_cusbutt_Click(sender As Object, e As EventArgs) Handles backimg_cusbutt.Click
         If backimg_box.ShowDialog = DialogResult.OK Then
             Try
+                ' The image is read into memory, so the file stays free, and the path is stored only
+                ' once it loads. The replaced image is released.
+                Dim old As Image = Main.BackgroundImage
+                Main.BackgroundImage = Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(backimg_box.FileName)))
+                If old IsNot Nothing Then old.Dispose()
                 My.Settings.backimg = backimg_box.FileName
                 backimg_prev.ImageLocation = My.Settings.backimg
-                Main.BackgroundImage = Image.FromFile(My.Settings.backimg)
             Catch ex As Exception
                 ' Any failure to set or load the image is shown in a message box.
                 MsgBox(ex.Message)
@@ -83,6 +87,7 @@ Public Class theme
     Private Sub backimg_defbutt_Click(sender As Object, e As EventArgs) Handles backimg_defbutt.Click
         My.Settings.backimg = ""
         backimg_prev.Image = Nothing
+        If Main.BackgroundImage IsNot Nothing Then Main.BackgroundImage.Dispose()
         Main.BackgroundImage = Nothing
     End Sub
 

@@ -21,7 +21,7 @@ Public Class tool
             wt.Close()
             Process.Start(hfpath)
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
     End Sub
     Private Sub deployconsole_butt_Click(sender As Object, e As EventArgs) Handles deployconsole_butt.Click

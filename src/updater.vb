@@ -17,7 +17,7 @@ Public Class updater
         delayer1.Stop()
 
         ' The hidden label only carries the mode. "auto" speaks only when an update exists, while
-        ' "forced" also reports offline and up-to-date.
+        ' "forced" also reports offline, up-to-date and a failed check.
         If trigger.Text = "auto" Then
 
             CheckForUpdates1()
@@ -58,12 +58,11 @@ Public Class updater
             ' ask the user if he wants to update the app.
 
             Dim request As HttpWebRequest = WebRequest.Create(My.Settings.updater_url)
-            Dim response As HttpWebResponse = request.GetResponse()
-            Dim sr As New StreamReader(response.GetResponseStream())
-
-            Dim line = sr.ReadToEnd()
+            Dim line As String
+            Using response As HttpWebResponse = request.GetResponse(), sr As New StreamReader(response.GetResponseStream())
+                line = sr.ReadToEnd()
+            End Using
             Dim current_version As String = Application.ProductVersion
-            sr.Close()
 
             Main.versionlab.Text = line
 
@@ -119,12 +118,11 @@ Public Class updater
             ' ask the user if he wants to update the app.
 
             Dim request As HttpWebRequest = WebRequest.Create(My.Settings.updater_url)
-            Dim response As HttpWebResponse = request.GetResponse()
-            Dim sr As New StreamReader(response.GetResponseStream())
-
-            Dim line = sr.ReadToEnd()
+            Dim line As String
+            Using response As HttpWebResponse = request.GetResponse(), sr As New StreamReader(response.GetResponseStream())
+                line = sr.ReadToEnd()
+            End Using
             Dim current_version As String = Application.ProductVersion
-            sr.Close()
 
             Main.versionlab.Text = line
 
@@ -177,6 +175,7 @@ Public Class updater
 
 
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "Hidden Fixer 1.9")
         End Try
 
     End Sub

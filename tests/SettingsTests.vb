@@ -125,6 +125,7 @@ Public Class SettingsTests
                    t.Show()
                    Dim tried As String = Path.Combine(My.Computer.FileSystem.SpecialDirectories.MyDocuments, "HFconsole_try.bat")
                    File.WriteAllText(tried, New String("o"c, 5000))
+                   Answer(OK)
                    t.tryconsole_butt.PerformClick()
                    Assert.Equal(t.hfconsole_box.Text, File.ReadAllText(tried))
                    Assert.Contains("attrib -h -s -r", t.hfconsole_box.Text)
@@ -133,13 +134,13 @@ Public Class SettingsTests
                    Answer(Pick(deployed), OK)
                    t.deployconsole_butt.PerformClick()
                    Assert.Equal(t.hfconsole_box.Text, File.ReadAllText(deployed))
-                   Assert.StartsWith("Hidden Fixer Tools: Hidden Fixer Console has been deployed", Seen(1))
+                   Assert.StartsWith("Hidden Fixer Tools: Hidden Fixer Console has been deployed", Seen(2))
                    t.hm_readonlycheck.Checked = True
                    t.browser.SelectedPath = d
                    Answer(OK, OK)
                    t.hm_browsebutt.PerformClick()
                    Assert.True(File.GetAttributes(d).HasFlag(FileAttributes.ReadOnly))
-                   Assert.Equal("Hidden Maker: Your choosen directory has been added file attributes", Seen(3))
+                   Assert.Equal("Hidden Maker: Your choosen directory has been added file attributes", Seen(4))
                    t.cpu_lab.Text = ""
                    Pump(2500, Function() t.cpu_lab.Text <> "")
                    Assert.Matches("^\d+%$", t.cpu_lab.Text)
