@@ -81,6 +81,9 @@ Friend Module UI
         Settings.autoupdate = "false"
         Settings.openafter = "false"
         Seen.Clear()
+        ' Mono's file dialogs open in the folder last used, kept in ~/.mono/mwf_config; listing /tmp,
+        ' where the runtime keeps its debug pipes, hangs, so the dialogs start in a folder of the test's.
+        GetType(Form).Assembly.GetType("System.Windows.Forms.MWFConfig").GetMethod("SetValue", BindingFlags.Static Or BindingFlags.Public Or BindingFlags.NonPublic).Invoke(Nothing, {"FileDialog", "LastFolder", TempDir()})
     End Sub
 
     ''' <summary>Keeps the message loop running for ms milliseconds, or until done says so.</summary>
