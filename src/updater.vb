@@ -20,12 +20,12 @@ Public Class updater
         ' "forced" also reports offline, up-to-date and a failed check.
         If trigger.Text = "auto" Then
 
-            CheckForUpdates1()
+            CheckForUpdatesAuto()
             Me.Close()
 
         ElseIf trigger.Text = "forced" Then
 
-            CheckForUpdates2()
+            CheckForUpdatesForced()
             Me.Close()
 
         End If
@@ -44,7 +44,7 @@ Public Class updater
         Return remote > current
     End Function
 
-    Public Sub CheckForUpdates1()
+    Public Sub CheckForUpdatesAuto()
 
         If My.Computer.Network.IsAvailable = False Then
 
@@ -104,7 +104,7 @@ Public Class updater
 
     End Sub
 
-    Public Sub CheckForUpdates2()
+    Public Sub CheckForUpdatesForced()
 
         If My.Computer.Network.IsAvailable = False Then
 
