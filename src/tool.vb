@@ -73,7 +73,7 @@ Public Class tool
         End If
     End Sub
 
-    Private Sub browsebutt_Click(sender As Object, e As EventArgs) Handles hm_browsebutt.Click
+    Private Sub hm_browsebutt_Click(sender As Object, e As EventArgs) Handles hm_browsebutt.Click
         Dim browsing As DialogResult
         browsing = Me.browser.ShowDialog
         If browsing = DialogResult.OK Then
@@ -106,7 +106,7 @@ Public Class tool
                 Else
                     Try
                         MsgBox(ex.Message, MsgBoxStyle.Critical, Main.langbox.Lines(353))
-                    Catch excepion As Exception
+                    Catch langEx As Exception
 
                     End Try
                 End If
