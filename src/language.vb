@@ -10,11 +10,11 @@ Public Class language
     ''' its own stream within one click.
     ''' </summary>
     Dim wt As StreamWriter
-    Dim mfe As FileStream
-    Dim mse As StreamReader
-    Dim see As System.Text.Encoding
+    Dim langstream As FileStream
+    Dim langreader As StreamReader
+    Dim langencoding As System.Text.Encoding
     Dim opD As New OpenFileDialog
-    Dim files As String = Nothing
+    Dim langfile As String = Nothing
     Private Sub language_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' The preview always shows the embedded English template, whatever pack is active. Open
         ' Editor and Save As both write this text.
@@ -23,21 +23,21 @@ Public Class language
     End Sub
     Private Sub open_butt_Click(sender As Object, e As EventArgs) Handles open_butt.Click
         ' The path is fixed, so every Open Editor click targets the same file in My Documents.
-        Dim pica As String = My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\HiddenFixer_19_English.txt"
+        Dim templatepath As String = My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\HiddenFixer_19_English.txt"
         Try
             ' An existing file is deleted first because File.AppendText would otherwise add the
             ' template after the old contents.
-            If My.Computer.FileSystem.FileExists(pica) = False Then
+            If My.Computer.FileSystem.FileExists(templatepath) = False Then
                 GoTo xx
             Else
-                Kill(pica)
+                Kill(templatepath)
             End If
 xx:
-            wt = File.AppendText(pica)
+            wt = File.AppendText(templatepath)
             wt.Write(lang_prev_box.Text)
             wt.Close()
             ' This opens the file with the program Windows associates with its extension.
-            Process.Start(pica)
+            Process.Start(templatepath)
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
@@ -238,15 +238,15 @@ MAC:
             End If
             opD.Filter = "Text Files (*.txt*)|*.txt|All Files (*.*)|*.*"
             If opD.ShowDialog() = Windows.Forms.DialogResult.OK Then
-                files = opD.FileName
+                langfile = opD.FileName
                 ' The pack is copied to a fixed temp name, overwriting any earlier import. Later
                 ' reads use this copy, not the user's file, so moving or editing the original has
                 ' no effect.
                 My.Computer.FileSystem.CopyFile(opD.FileName, My.Computer.FileSystem.SpecialDirectories.Temp & "\HiddenFixer_lang.txt", True)
-                files = My.Computer.FileSystem.SpecialDirectories.Temp & "\HiddenFixer_lang.txt"
+                langfile = My.Computer.FileSystem.SpecialDirectories.Temp & "\HiddenFixer_lang.txt"
                 ' The setting is changed before the file is read. If reading or relabelling fails,
                 ' it still points at the temp copy.
-                My.Settings.lang = files
+                My.Settings.lang = langfile
                 loadlang()
                 If My.Settings.lang = "default" Then
                     MsgBox("Language settings have been customized", MsgBoxStyle.Information, "Imported Language")
@@ -266,12 +266,12 @@ MAC:
     Friend Sub loadlang()
         ' Encoding.Default is the system ANSI code page. StreamReader still switches to
         ' UTF-8 or UTF-16 when the file starts with a byte order mark.
-        see = System.Text.Encoding.Default
-        mfe = New FileStream(My.Settings.lang, FileMode.Open, FileAccess.Read)
-        mse = New StreamReader(mfe, see)
-        Main.langbox.Text = mse.ReadToEnd()
+        langencoding = System.Text.Encoding.Default
+        langstream = New FileStream(My.Settings.lang, FileMode.Open, FileAccess.Read)
+        langreader = New StreamReader(langstream, langencoding)
+        Main.langbox.Text = langreader.ReadToEnd()
         ' Closing the reader also closes the FileStream beneath it.
-        mse.Close()
+        langreader.Close()
         ' Pack texts sit at fixed zero-based line numbers, mostly three apart, so Lines(5)
         ' is the sixth line of the file. A pack with fewer lines than an index requested
         ' throws at that assignment.
